@@ -7,7 +7,7 @@ Partial Public Class FrmCadFunc
     ''' Enter is turned into Tab so that it moves focus to the next field instead of confirming. The
     ''' form sees keys typed in its child controls only when KeyPreview is on.
     ''' </summary>
-    Private Sub FrmCadFunc_KeyDown(ByVal sender As Object, ByVal e As System.Windows.Forms.KeyEventArgs)
+    Private Sub FrmCadFunc_KeyDown(ByVal sender As Object, ByVal e As System.Windows.Forms.KeyEventArgs) Handles MyBase.KeyDown
         Select Case e.KeyCode
             Case Keys.Enter
                 SendKeys.Send("{Tab}")
@@ -24,7 +24,7 @@ Partial Public Class FrmCadFunc
     ''' Fills the fields either with defaults for a new hire or with the saved employee row. The
     ''' form always opens on the first tab with focus on the name field.
     ''' </summary>
-    Private Sub FrmCadFunc_Load(ByVal sender As System.Object, ByVal e As System.EventArgs)
+    Private Sub FrmCadFunc_Load(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles MyBase.Load
 
         TxtNome.Select()
 
@@ -277,6 +277,7 @@ Partial Public Class FrmCadFunc
                     TxtMatriculaDep1.Text = Dr.Item("Dependente1_Matricula")
                     TxtLocalNascDep1.Text = Dr.Item("Dependente1_LocalNasc")
                     TxtUfNascDep1.Text = Dr.Item("Dependente1_UfNasc")
+                    DtNascDep1.Text = Dr.Item("Dependente1_Nascim")
 
                     TxtNomeDep2.Text = Dr.Item("Dependente2_Nome")
                     TxtCpfDep2.Text = Dr.Item("Dependente2_CPF")
@@ -292,6 +293,7 @@ Partial Public Class FrmCadFunc
                     TxtMatriculaDep2.Text = Dr.Item("Dependente2_Matricula")
                     TxtLocalNascDep2.Text = Dr.Item("Dependente2_LocalNasc")
                     TxtUfNascDep2.Text = Dr.Item("Dependente2_UfNasc")
+                    DtNascDep2.Text = Dr.Item("Dependente2_Nascim")
 
                     TxtNomeDep3.Text = Dr.Item("Dependente3_Nome")
                     TxtCpfDep3.Text = Dr.Item("Dependente3_CPF")
@@ -307,6 +309,7 @@ Partial Public Class FrmCadFunc
                     TxtMatriculaDep3.Text = Dr.Item("Dependente3_Matricula")
                     TxtLocalNascDep3.Text = Dr.Item("Dependente3_LocalNasc")
                     TxtUfNascDep3.Text = Dr.Item("Dependente3_UfNasc")
+                    DtNascDep3.Text = Dr.Item("Dependente3_Nascim")
 
                     ' This column is compared with the uppercase "SIM", unlike the "Sim" used for
                     ' the disability columns. The stored spelling must match the one each check
@@ -350,6 +353,197 @@ Partial Public Class FrmCadFunc
         ' This runs in both branches, so the form always starts on the first tab.
         TabControl1.SelectedTab = TabPage1
 
+    End Sub
+
+    ''' <summary>
+    ''' Checks the name, the CPFs and the PIS, then stores the hire: an INSERT for Tag "NEW", else an
+    ''' UPDATE of the row whose ID is vp_IDFunc. A blank CPF or PIS is allowed.
+    ''' </summary>
+    Private Sub BtnGravar_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles BtnGravar.Click
+        If Trim(TxtNome.Text) = "" Then
+            Campo_Invalido("O nome do funcionário não pode ficar em branco!", TxtNome)
+            Exit Sub
+        End If
+        Dim Cpfs() As MaskedTextBox = {TxtCPF, TxtCpfDep1, TxtCpfDep2, TxtCpfDep3}
+        Dim NomesCpf() As String = {"funcionário", "dependente 1", "dependente 2", "dependente 3"}
+        For I As Integer = 0 To Cpfs.Length - 1
+            If Fg_ConvNumero(Cpfs(I).Text) <> "" AndAlso Not Calc_CPF(Fg_ConvNumero(Cpfs(I).Text)) Then
+                Campo_Invalido("O CPF do " & NomesCpf(I) & " é inválido!", Cpfs(I))
+                Exit Sub
+            End If
+        Next
+        If Fg_ConvNumero(TxtPIS.Text) <> "" AndAlso Not Calc_PIS(Fg_ConvNumero(TxtPIS.Text)) Then
+            Campo_Invalido("O PIS do funcionário é inválido!", TxtPIS)
+            Exit Sub
+        End If
+
+        If Abre_Conexão() Then
+            Try
+                Dim Cmd As OleDbCommand = CN.CreateCommand
+                ' Each value goes with its column; the "?" bind in the order the values are added.
+                Dim Colunas As New List(Of String)
+                Dim Campo = Sub(Coluna As String, Valor As Object)
+                                Colunas.Add(Coluna)
+                                Cmd.Parameters.AddWithValue("@" & Coluna, Valor)
+                            End Sub
+                Campo("NomeFunc", TxtNome.Text)
+                Campo("Sexo", IIf(OptMasculino.Checked, "M", "F"))
+                Campo("CPF", TxtCPF.Text)
+                Campo("PIS", TxtPIS.Text)
+                Campo("DataPis", DtPis.Text)
+                Campo("RG", TxtIdentidade.Text)
+                Campo("OrgaoRG", TxtOrgaoEmissorIdent.Text)
+                Campo("DataRG", DtIdentidade.Text)
+                Campo("CTPS", TxtCtps.Text)
+                Campo("SerieCtps", TxtSerieCtps.Text)
+                Campo("UFCtps", TxtUfCtps.Text)
+                Campo("RegOrgaoClasse", TxtRegOrgaoClasse.Text)
+                Campo("OrgaoClasse", TxtExpOrgaoClasse.Text)
+                Campo("DataOrgaoClasse", DtOrgaoClasse.Text)
+                Campo("CNH", TxtCnh.Text)
+                Campo("OrgaoCNH", TxtExpeditorCnh.Text)
+                Campo("DataCnh", DtCnh.Text)
+                Campo("CatCnh", TxtCatCnh.Text)
+                Campo("DataNasc", DtNascimento.Text)
+                Campo("MunicNasc", TxtMunicNasc.Text)
+                Campo("CodMunicNasc", TxtCodMunicNasc.Text)
+                Campo("UFNasc", TxtUfNasc.Text)
+                Campo("Nacionalidade", CbNacion.Text)
+                Campo("NomePai", TxtNomePai.Text)
+                Campo("NomeMae", TxtNomeMae.Text)
+                Campo("Endereco", TxtEnd.Text)
+                Campo("NumEnd", TxtNumEnd.Text)
+                Campo("CEP", TxtCep.Text)
+                Campo("Complemento", TxtComplEnd.Text)
+                Campo("Bairro", TxtBairroEnd.Text)
+                Campo("MunicEnd", TxtMunicEnd.Text)
+                Campo("CodMunicEnd", TxtCodMunicEnd.Text)
+                Campo("UfEnd", TxtUfEnd.Text)
+                Campo("DefFisica", IIf(ChkDefFisica.Checked, "Sim", "Não"))
+                Campo("DefVisual", IIf(ChkDefVisual.Checked, "Sim", "Não"))
+                Campo("DefAuditiva", IIf(ChkDefAuditiva.Checked, "Sim", "Não"))
+                Campo("DefMental", IIf(ChkDefMental.Checked, "Sim", "Não"))
+                Campo("DefIntelectual", IIf(ChkDefIntelectual.Checked, "Sim", "Não"))
+                Campo("Fone", TxtFone.Text)
+                Campo("Celular", TxtCelular.Text)
+                Campo("Email", TxtEmail.Text)
+                Campo("DataAdmissao", DtAdmissao.Text)
+                Campo("Reabilitado", CbDefReabilitado.Text)
+                Campo("PaisNasc", CBPaisNasc.Text)
+                Campo("EstadoCivil", CbEstCivil.Text)
+                Campo("Raca", CbRaca.Text)
+                Campo("GrauInstrucao", CbInstrucao.Text)
+                Campo("TipoLogradouro", CbTipoLogradouro.Text)
+                Campo("DataCtps", DtCtps.Text)
+                Campo("UfIdent", TxtUfIdent.Text)
+                Campo("TituloEleit", TxtTituloEleit.Text)
+                Campo("ZonaEleit", TxtZonaEleit.Text)
+                Campo("SecaoEleit", TxtSecaoEleit.Text)
+                Campo("Reservista", TxtReservista.Text)
+                Campo("Salario", TxtSalario.Text)
+                Campo("TipoSal", CbTipoSal.Text)
+                Campo("Categoria", CbCategoria.Text)
+                Campo("Dependente1_Nome", TxtNomeDep1.Text)
+                Campo("Dependente1_CPF", TxtCpfDep1.Text)
+                Campo("Dependente1_Sexo", IIf(OptMascDep1.Checked, "M", "F"))
+                Campo("Dependente1_Parentesco", CboParentDep1.Text)
+                Campo("Dependente1_Cartorio", TxtCartorioDep1.Text)
+                Campo("Dependente1_Livro", TxtLivroDep1.Text)
+                Campo("Dependente1_Folha", TxtFolhaDep1.Text)
+                Campo("Dependente1_Matricula", TxtMatriculaDep1.Text)
+                Campo("Dependente1_LocalNasc", TxtLocalNascDep1.Text)
+                Campo("Dependente1_UfNasc", TxtUfNascDep1.Text)
+                Campo("Dependente1_Nascim", DtNascDep1.Text)
+                Campo("Dependente2_Nome", TxtNomeDep2.Text)
+                Campo("Dependente2_CPF", TxtCpfDep2.Text)
+                Campo("Dependente2_Sexo", IIf(OptMascDep2.Checked, "M", "F"))
+                Campo("Dependente2_Parentesco", CboParentDep2.Text)
+                Campo("Dependente2_Cartorio", TxtCartorioDep2.Text)
+                Campo("Dependente2_Livro", TxtLivroDep2.Text)
+                Campo("Dependente2_Folha", TxtFolhaDep2.Text)
+                Campo("Dependente2_Matricula", TxtMatriculaDep2.Text)
+                Campo("Dependente2_LocalNasc", TxtLocalNascDep2.Text)
+                Campo("Dependente2_UfNasc", TxtUfNascDep2.Text)
+                Campo("Dependente2_Nascim", DtNascDep2.Text)
+                Campo("Dependente3_Nome", TxtNomeDep3.Text)
+                Campo("Dependente3_CPF", TxtCpfDep3.Text)
+                Campo("Dependente3_Sexo", IIf(OptMascDep3.Checked, "M", "F"))
+                Campo("Dependente3_Parentesco", CboParentDep3.Text)
+                Campo("Dependente3_Cartorio", TxtCartorioDep3.Text)
+                Campo("Dependente3_Livro", TxtLivroDep3.Text)
+                Campo("Dependente3_Folha", TxtFolhaDep3.Text)
+                Campo("Dependente3_Matricula", TxtMatriculaDep3.Text)
+                Campo("Dependente3_LocalNasc", TxtLocalNascDep3.Text)
+                Campo("Dependente3_UfNasc", TxtUfNascDep3.Text)
+                Campo("Dependente3_Nascim", DtNascDep3.Text)
+                Campo("BenSeg", IIf(ChkBenSeg.Checked, "SIM", "NÃO"))
+                Campo("NomeConjuge", TxtNomeConjuge.Text)
+                Campo("DtNascConjuge", DtNascConjuge.Text)
+                Campo("Sindicato", TxtSindicato.Text)
+                Campo("Funcao", TxtFuncao.Text)
+                Campo("Horario", TxtHorario.Text)
+                Campo("Obs", TxtObs.Text)
+                Campo("Prazo1", TxtPrazo1.Text)
+                Campo("Prazo2", TxtPrazo2.Text)
+                Campo("NumCartaoPonto", TxtCartaoPonto.Text)
+                Campo("RecebeADT", IIf(ChkRecebeAdt.Checked, "SIM", "NÃO"))
+                If Me.Tag = "NEW" Then
+                    Cmd.CommandText = "INSERT INTO Func (" & String.Join(", ", Colunas) & ") VALUES (" & String.Join(", ", Colunas.Select(Function(Coluna) "?")) & ")"
+                Else
+                    Cmd.CommandText = "UPDATE Func SET " & String.Join(" = ?, ", Colunas) & " = ? WHERE ID_Func = ?"
+                    Cmd.Parameters.AddWithValue("@ID_Func", vp_IDFunc)
+                End If
+                Cmd.ExecuteNonQuery()
+                CN.Close()
+                Cmd.Dispose()
+                Call BtnSair_Click(sender, e)
+            Catch ex As Exception
+                MessageBox.Show("Ocorreu um erro: " & ex.ToString, "Módulo Admissão RalviZa", MessageBoxButtons.OK, MessageBoxIcon.Exclamation)
+            Finally
+                If CN.State = ConnectionState.Open Then CN.Close()
+            End Try
+        End If
+    End Sub
+
+    ''' <summary>
+    ''' Names the field that failed a check and puts the focus on it, on its own tab.
+    ''' </summary>
+    Private Sub Campo_Invalido(ByVal Mensagem As String, ByVal Campo As Control)
+        MsgBox(Mensagem, MsgBoxStyle.Exclamation, "Módulo Admissão RalviZa")
+        Dim Pagina As Control = Campo
+        Do Until TypeOf Pagina Is TabPage
+            Pagina = Pagina.Parent
+        Loop
+        TabControl1.SelectedTab = Pagina
+        Campo.Select()
+    End Sub
+
+    ''' <summary>
+    ''' Close only hides a modal form, so it is disposed too: the next opening starts from the designer
+    ''' state.
+    ''' </summary>
+    Private Sub BtnSair_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles BtnSair.Click
+        Me.Close()
+        Me.Dispose()
+    End Sub
+
+    Private Sub BtnPesqMunicNasc_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles BtnPesqMunicNasc.Click
+        ' The search fills the group its Tag names.
+        FrmPesqMunic.Tag = "Nasc"
+        FrmPesqMunic.ShowDialog()
+    End Sub
+
+    Private Sub BtnPesqMunicEnd_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles BtnPesqMunicEnd.Click
+        FrmPesqMunic.Tag = "End"
+        FrmPesqMunic.ShowDialog()
+    End Sub
+
+    Private Sub TxtMunicNasc_KeyDown(ByVal sender As Object, ByVal e As KeyEventArgs) Handles TxtMunicNasc.KeyDown
+        If e.KeyCode = Keys.F4 Then Call BtnPesqMunicNasc_Click(sender, e)
+    End Sub
+
+    Private Sub TxtMunicEnd_KeyDown(ByVal sender As Object, ByVal e As KeyEventArgs) Handles TxtMunicEnd.KeyDown
+        If e.KeyCode = Keys.F4 Then Call BtnPesqMunicEnd_Click(sender, e)
     End Sub
 
 End Class
