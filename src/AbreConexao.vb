@@ -9,14 +9,11 @@ Module AbreConexao
                  & "Data Source=" & System.Windows.Forms.Application.StartupPath & _
                     "\FolhaAdmissoes.mdb;" & "Jet OLEDB:Database Password=;")
             CN.Open()
+            Cf = True
         Catch ex As Exception
             MessageBox.Show("Ocorreu um erro: " & ex.ToString, _
             "Sistema Controle", MessageBoxButtons.OK, _
             MessageBoxIcon.Exclamation)
-        Finally
-            ' Runs even after a failed Open, so this always returns True; check CN.State for
-            ' success.
-            Cf = True
         End Try
         Return Cf
     End Function
