@@ -713,6 +713,9 @@ Public Class FrmAbertura
             MsgMail.From = New MailAddress("<" & Remetente & ">")
             ' Para
             MsgMail.To.Add("<" & Destinatario & ">")
+            ' cópias
+            If CopiaCC <> "" Then MsgMail.CC.Add(CopiaCC)
+            If CopiaCCO <> "" Then MsgMail.Bcc.Add(CopiaCCO)
             ' prioridade da mensagem
             MsgMail.Priority = MailPriority.Normal
             ' Esta infomação deve ou não ser no formato html?
