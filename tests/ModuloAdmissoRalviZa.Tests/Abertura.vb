@@ -92,6 +92,16 @@ Public Class Abertura
     End Sub
 
     <Fact>
+    Public Sub Pasta_escolhida_vai_para_o_caminho()
+        Acoes.Enqueue(Sub(F)
+                          Janela.FBD1.SelectedPath = Pasta
+                          F.DialogResult = DialogResult.OK
+                      End Sub)
+        Janela.BtnLocalArq.PerformClick()
+        Assert.Equal(Pasta, Janela.TxtCaminho.Text)
+    End Sub
+
+    <Fact>
     Public Sub Sair_com_nao_mantem_a_janela()
         Respostas.Enqueue(DialogResult.No)
         Tecla(Janela, Keys.Escape)
