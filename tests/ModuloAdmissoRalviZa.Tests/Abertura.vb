@@ -27,11 +27,6 @@ Public Class Abertura
         Termina()
     End Sub
 
-    Private Sub Marca(ByVal Linha As Integer)
-        Janela.GridFunc.CurrentCell = Janela.GridFunc.Rows(Linha).Cells(2)
-        Dispara(Janela.GridFunc, "OnCellContentClick", New DataGridViewCellEventArgs(0, Linha))
-    End Sub
-
     <Fact>
     Public Sub Lista_as_admissoes_desmarcadas()
         Assert.Equal(4, Janela.GridFunc.RowCount)
@@ -43,10 +38,10 @@ Public Class Abertura
 
     <Fact>
     Public Sub Gera_so_as_marcadas_com_cada_campo_no_lugar()
-        Marca(0)
-        Marca(2)
-        Marca(1)
-        Marca(1)
+        Marca(Janela, 0)
+        Marca(Janela, 2)
+        Marca(Janela, 1)
+        Marca(Janela, 1)
         Janela.TxtCaminho.Text = Pasta
         Janela.BtnGerar.PerformClick()
         Dim Linhas = IO.File.ReadAllLines(IO.Path.Combine(Pasta, "ADMISSOES_RALVIZA.txt"))
@@ -62,11 +57,11 @@ Public Class Abertura
 
     <Fact>
     Public Sub Nao_gera_sem_pasta_nem_sem_marcadas()
-        Marca(0)
+        Marca(Janela, 0)
         Janela.TxtCaminho.Text = ""
         Janela.BtnGerar.PerformClick()
         Janela.TxtCaminho.Text = Pasta
-        Marca(0)
+        Marca(Janela, 0)
         Janela.BtnGerar.PerformClick()
         Assert.Equal({"Caminho não pode ser nulo!", "Nenhum registro foi selecionado para a geração do arquivo!" & vbNewLine & "O Arquivo foi gerado vazio!"}, Mensagens)
         Assert.Empty(IO.Directory.GetFiles(Pasta))

@@ -144,8 +144,7 @@ Public Class Cadastro
         Assert.All(Maria, Sub(Campo) Assert.Equal(Campo.Value, Gravada(Campo.Key)))
 
         Janela.TxtCaminho.Text = IO.Path.GetTempPath()
-        Janela.GridFunc.CurrentCell = Janela.GridFunc.Rows(0).Cells(2)
-        Dispara(Janela.GridFunc, "OnCellContentClick", New DataGridViewCellEventArgs(0, 0))
+        Marca(Janela, 0)
         Tecla(Janela, Keys.F5)
         Dim Campos = IO.File.ReadAllLines(IO.Path.Combine(IO.Path.GetTempPath(), "ADMISSOES_RALVIZA.txt"))(0).Split(";"c)
         Assert.Equal({"Maria Oliveira", "F", "529.982.247-25", "10112345678"}, Campos.Take(4))

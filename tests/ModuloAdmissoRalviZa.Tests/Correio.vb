@@ -59,8 +59,7 @@ Public Class Correio
 
     Private Sub Gera()
         Janela.TxtCaminho.Text = IO.Path.GetTempPath()
-        Janela.GridFunc.CurrentCell = Janela.GridFunc.Rows(0).Cells(2)
-        Dispara(Janela.GridFunc, "OnCellContentClick", New DataGridViewCellEventArgs(0, 0))
+        Marca(Janela, 0)
         Janela.BtnGerar.PerformClick()
         Mensagens.Clear()
     End Sub

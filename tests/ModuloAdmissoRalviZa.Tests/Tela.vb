@@ -50,6 +50,12 @@ Module Tela
         Alvo.GetType().GetMethod(Metodo, BindingFlags.NonPublic Or BindingFlags.Instance).Invoke(Alvo, {Args})
     End Sub
 
+    ''' <summary>A click on the "Gerar" cell of a row of the main window's list.</summary>
+    Public Sub Marca(ByVal Janela As FrmAbertura, ByVal Linha As Integer)
+        Janela.GridFunc.CurrentCell = Janela.GridFunc.Rows(Linha).Cells(2)
+        Dispara(Janela.GridFunc, "OnCellContentClick", New DataGridViewCellEventArgs(0, Linha))
+    End Sub
+
     Public Sub Tecla(ByVal Alvo As Control, ByVal Codigo As Keys)
         Dispara(Alvo, "OnKeyDown", New KeyEventArgs(Codigo))
     End Sub
