@@ -14,20 +14,21 @@ Public Class ConfigMail
             Dim DR As OleDb.OleDbDataReader = CMD.ExecuteReader
             DR.Read()
             If DR.HasRows Then
-                TxtCC.Text = DR("CC")
-                TxtCCO.Text = DR("CCO")
-                TxtDestinatario.Text = DR("Destinatario")
-                TxtMensagem.Text = DR("Mensagem")
-                TxtRemetente.Text = DR("Rementente")
-                TxtSenha.Text = DR("Senha")
-                TxtSmtp.Text = DR("SMTP")
+                ' A null column is shown blank.
+                TxtCC.Text = DR("CC") & ""
+                TxtCCO.Text = DR("CCO") & ""
+                TxtDestinatario.Text = DR("Destinatario") & ""
+                TxtMensagem.Text = DR("Mensagem") & ""
+                TxtRemetente.Text = DR("Rementente") & ""
+                TxtSenha.Text = DR("Senha") & ""
+                TxtSmtp.Text = DR("SMTP") & ""
                 ' A null port is shown as 587.
                 TxtPorta.Text = IIf(IsDBNull(DR("Porta")) = True, "587", DR("Porta"))
-                DR.Close()
-                CN.Close()
-                CN.Dispose()
-                CMD.Dispose()
             End If
+            DR.Close()
+            CN.Close()
+            CN.Dispose()
+            CMD.Dispose()
         End If
     End Sub
 
@@ -52,6 +53,8 @@ Public Class ConfigMail
                 Close()
             Catch ex As Exception
                 MessageBox.Show("Ocorreu um erro: " + ex.ToString, "Módulo Admissão RalviZa", MessageBoxButtons.OK, MessageBoxIcon.Exclamation)
+            Finally
+                If CN.State = ConnectionState.Open Then CN.Close()
             End Try
         End If
     End Sub

@@ -41,7 +41,7 @@ Public Class FrmAbertura
     ''' <summary>
     ''' Rebuilds the grid from Func. Cell order is fixed: 0 check box, 1 hidden ID, 2 name, 3
     ''' admission date. Other methods read Cells(0) and Cells(1) by index. If Abre_Conexão returns
-    ''' False the grid stays empty with no message.
+    ''' False the grid stays empty after Abre_Conexão's own error message.
     ''' </summary>
     Private Sub Carrega_Grid_Func()
         GridFunc.Rows.Clear()
@@ -66,10 +66,10 @@ Public Class FrmAbertura
     ''' field shifts every later column.
     ''' </summary>
     Private Sub Sl_Gera_Arq_txt()
+        Dim ArquivoGera As StreamWriter = Nothing
         Try
             Dim Condição As String
             Dim Contador As Integer
-            Dim ArquivoGera As StreamWriter
             Dim cmd As OleDbCommand
             Dim DR1 As OleDbDataReader
             Dim Parametros As New List(Of Object)
@@ -506,7 +506,8 @@ Public Class FrmAbertura
             MessageBox.Show("Ocorreu um erro: " & exc.ToString,
                 "Módulo Admissão RalviZa", MessageBoxButtons.OK, MessageBoxIcon.Exclamation)
         Finally
-            ' Closes the shared connection if an exception left it open.
+            ' Closes the writer and the shared connection if an exception left them open.
+            If ArquivoGera IsNot Nothing Then ArquivoGera.Close()
             If CN.State = ConnectionState.Open Then CN.Close()
         End Try
     End Sub
@@ -588,6 +589,8 @@ Public Class FrmAbertura
         Catch ex As Exception
             MsgBox("Não existe registro a excluir!", vbInformation, "Módulo Admissão RalviZa")
             Exit Sub
+        Finally
+            If CN.State = ConnectionState.Open Then CN.Close()
         End Try
 
     End Sub
@@ -652,19 +655,20 @@ Public Class FrmAbertura
             If dr1.HasRows = True Then
                 'montagem do e-mail
                 Assunto = "Arquivo de admissões enviado apartir do módulo (Admissões RalviZa)"
-                CopiaCC = dr1("CC")
-                CopiaCCO = dr1("CCO")
-                Destinatario = dr1("Destinatario")
-                Conteudo = dr1("Mensagem")
-                Remetente = dr1("Rementente")
-                Senha = dr1("Senha")
-                ServidorSmtp = dr1("SMTP")
-                Porta = dr1("Porta")
-                dr1.Close()
-                CN.Close()
-                CN.Dispose()
-                cmd.Dispose()
+                ' A null column reads as blank.
+                CopiaCC = dr1("CC") & ""
+                CopiaCCO = dr1("CCO") & ""
+                Destinatario = dr1("Destinatario") & ""
+                Conteudo = dr1("Mensagem") & ""
+                Remetente = dr1("Rementente") & ""
+                Senha = dr1("Senha") & ""
+                ServidorSmtp = dr1("SMTP") & ""
+                Porta = dr1("Porta") & ""
             End If
+            dr1.Close()
+            CN.Close()
+            CN.Dispose()
+            cmd.Dispose()
         End If
 
         ' Only the first empty setting is reported. Answering No ends the method without sending,
@@ -746,6 +750,8 @@ Public Class FrmAbertura
             Cliente = New SmtpClient(ServidorSmtp, Porta)
             ' configura as credenciais para passar por autenticação
             Cliente.Credentials = New System.Net.NetworkCredential(Remetente, Senha)
+            ' a senha e o anexo só seguem depois do STARTTLS
+            Cliente.EnableSsl = True
             Cliente.Host = ServidorSmtp
             ' Porta is a String that VB converts to Integer here and in the constructor; a
             ' non-numeric value raises an exception.

@@ -18,8 +18,8 @@ Public Class FrmPesqMunic
     Private Sub FrmPesqMunic_Load(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles MyBase.Load
         TxtPesquisa.Select() 'Seta o cursor no textbox
         TxtPesquisa.Text = "" 'Limpa o texbox
-        ' The grid fills only if the connection opens. Otherwise it stays empty and no error is
-        ' shown.
+        ' The grid fills only if the connection opens. Otherwise it stays empty after Abre_Conexão's
+        ' own error message.
         If Abre_Conexão() Then
             '########## INICIO DO COMANDO SQL ##########
             'Criando o objeto Comando
@@ -31,25 +31,29 @@ Public Class FrmPesqMunic
 
             'Lendo o arquivo no Access
             Dim Sqlrd As OleDbDataReader
-            Sqlrd = SqlComm.ExecuteReader()
+            Try
+                Sqlrd = SqlComm.ExecuteReader()
 
-            'Lendo o Sqlrd no Loop While
-            While Sqlrd.Read()
-                '########## FIM DO COMANDO SQL ##########
-                '########## INICIO DO RESULTADO ##########
-                GridCidade.Rows.Add(Sqlrd("Nome"), Sqlrd("CodMunic"), Sqlrd("UF"))
-                '########## FIM DO RESULTADO ##########
-            End While
+                'Lendo o Sqlrd no Loop While
+                While Sqlrd.Read()
+                    '########## FIM DO COMANDO SQL ##########
+                    '########## INICIO DO RESULTADO ##########
+                    GridCidade.Rows.Add(Sqlrd("Nome"), Sqlrd("CodMunic"), Sqlrd("UF"))
+                    '########## FIM DO RESULTADO ##########
+                End While
 
-            'Fechando os controles
-            Sqlrd.Close()
-            SqlComm.Dispose()
+                'Fechando os controles
+                Sqlrd.Close()
+                SqlComm.Dispose()
 
-            'Fechando a conexao do banco
-            CN.Close()
-            ' CN is disposed after every query, so each search relies on Abre_Conexão to supply it
-            ' again.
-            CN.Dispose()
+                'Fechando a conexao do banco
+                CN.Close()
+                ' CN is disposed after every query, so each search relies on Abre_Conexão to supply it
+                ' again.
+                CN.Dispose()
+            Finally
+                If CN.State = ConnectionState.Open Then CN.Close()
+            End Try
         End If
     End Sub
 
@@ -96,23 +100,27 @@ Public Class FrmPesqMunic
 
             'Lendo o arquivo no Access
             Dim Sqlrd As OleDbDataReader
-            Sqlrd = SqlComm.ExecuteReader()
+            Try
+                Sqlrd = SqlComm.ExecuteReader()
 
-            'Lendo o Sqlrd no Loop While
-            While Sqlrd.Read()
-                '########## FIM DO COMANDO SQL ##########
-                '########## INICIO DO RESULTADO ##########
-                GridCidade.Rows.Add(Sqlrd("Nome"), Sqlrd("CodMunic"), Sqlrd("UF"))
-                '########## FIM DO RESULTADO ##########
-            End While
+                'Lendo o Sqlrd no Loop While
+                While Sqlrd.Read()
+                    '########## FIM DO COMANDO SQL ##########
+                    '########## INICIO DO RESULTADO ##########
+                    GridCidade.Rows.Add(Sqlrd("Nome"), Sqlrd("CodMunic"), Sqlrd("UF"))
+                    '########## FIM DO RESULTADO ##########
+                End While
 
-            'Fechando os controles
-            Sqlrd.Close()
-            SqlComm.Dispose()
+                'Fechando os controles
+                Sqlrd.Close()
+                SqlComm.Dispose()
 
-            'Fechando a conexao do banco
-            CN.Close()
-            CN.Dispose()
+                'Fechando a conexao do banco
+                CN.Close()
+                CN.Dispose()
+            Finally
+                If CN.State = ConnectionState.Open Then CN.Close()
+            End Try
         End If
     End Sub
 

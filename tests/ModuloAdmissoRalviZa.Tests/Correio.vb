@@ -1,5 +1,9 @@
 Imports System.Net
+Imports System.Net.Security
 Imports System.Net.Sockets
+Imports System.Security.Cryptography
+Imports System.Security.Cryptography.X509Certificates
+Imports Mono.Security.X509
 
 ''' <summary>E-mail settings (ConfigMail) and sending the generated file from the main window.</summary>
 Public Class Correio
@@ -9,6 +13,18 @@ Public Class Correio
     Private ReadOnly Servidor As New TcpListener(IPAddress.Loopback, 0)
     ''' <summary>What the listener received: one entry a RCPT TO, then the message itself.</summary>
     Private ReadOnly Recebido As New List(Of String)
+    ''' <summary>The listener's own certificate, made for the run (Mono has no CertificateRequest); the program trusts only it.</summary>
+    Private Shared ReadOnly Certificado As X509Certificate2 = Certifica()
+
+    Private Shared Function Certifica() As X509Certificate2
+        Dim Chave As New RSACryptoServiceProvider(2048)
+        Dim Construtor As New X509CertificateBuilder(3) With {.SerialNumber = {1}, .IssuerName = "CN=127.0.0.1", .SubjectName = "CN=127.0.0.1",
+            .SubjectPublicKey = Chave, .NotBefore = Date.Now.AddDays(-1), .NotAfter = Date.Now.AddDays(1), .Hash = "SHA256"}
+        Dim Pacote As New PKCS12 With {.Password = "teste"}
+        Pacote.AddCertificate(New Mono.Security.X509.X509Certificate(Construtor.Sign(Chave)))
+        Pacote.AddPkcs8ShroudedKeyBag(Chave)
+        Return New X509Certificate2(Pacote.GetBytes(), "teste")
+    End Function
 
     Public Sub New()
         Inicia()
@@ -17,26 +33,42 @@ Public Class Correio
         Sql("UPDATE ConfigMail SET CC = 'copia@exemplo.com', CCO = 'oculta@exemplo.com', Destinatario = 'folha@exemplo.com', " &
             "Mensagem = 'Segue o arquivo', Rementente = 'rh@exemplo.com', Senha = 'segredo', SMTP = '127.0.0.1', " &
             "Porta = '" & CType(Servidor.LocalEndpoint, IPEndPoint).Port & "'")
+        ServicePointManager.ServerCertificateValidationCallback = Function(Origem, Cert, Cadeia, Erros) Cert.GetCertHashString() = Certificado.GetCertHashString()
         Janela = New FrmAbertura
         Janela.Show()
     End Sub
 
     Public Sub Dispose() Implements IDisposable.Dispose
+        ServicePointManager.ServerCertificateValidationCallback = Nothing
         Servidor.Stop()
         Janela.Dispose()
         Termina()
     End Sub
 
-    ''' <summary>A plain SMTP listener for one session, on a thread of its own.</summary>
+    ''' <summary>An SMTP listener for one session, on a thread of its own, that takes mail only after STARTTLS.</summary>
     Private Sub Escuta()
         Dim Tarefa As New Threading.Thread(
             Sub()
-                Using Cliente = Servidor.AcceptTcpClient(), Fluxo = Cliente.GetStream(),
-                      Leitor As New IO.StreamReader(Fluxo), Escritor As New IO.StreamWriter(Fluxo) With {.AutoFlush = True, .NewLine = vbCrLf}
+                Using Cliente = Servidor.AcceptTcpClient()
+                    Dim Fluxo As IO.Stream = Cliente.GetStream()
+                    Dim Leitor As New IO.StreamReader(Fluxo), Escritor As New IO.StreamWriter(Fluxo) With {.AutoFlush = True, .NewLine = vbCrLf}
                     Escritor.WriteLine("220 teste")
                     Do
                         Dim Linha = Leitor.ReadLine()
                         If Linha Is Nothing OrElse Linha.StartsWith("QUIT") Then Exit Do
+                        If Linha.StartsWith("EHLO") AndAlso TypeOf Fluxo IsNot SslStream Then Escritor.WriteLine("250-STARTTLS")
+                        If Linha.StartsWith("MAIL") AndAlso TypeOf Fluxo IsNot SslStream Then
+                            Escritor.WriteLine("530 STARTTLS primeiro")
+                            Continue Do
+                        End If
+                        If Linha = "STARTTLS" Then
+                            Escritor.WriteLine("220 pronto")
+                            Fluxo = New SslStream(Fluxo)
+                            CType(Fluxo, SslStream).AuthenticateAsServer(Certificado)
+                            Leitor = New IO.StreamReader(Fluxo)
+                            Escritor = New IO.StreamWriter(Fluxo) With {.AutoFlush = True, .NewLine = vbCrLf}
+                            Continue Do
+                        End If
                         If Linha.StartsWith("RCPT TO:") Then Recebido.Add(Linha.Substring(8))
                         If Linha = "DATA" Then
                             Escritor.WriteLine("354 fim com .")
