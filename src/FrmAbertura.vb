@@ -19,15 +19,15 @@ Public Class FrmAbertura
 
         Select Case e.KeyCode
             Case Keys.Escape
-                Call BtnExit_Click_1(sender, e)
+                Call BtnExit_Click(sender, e)
             Case Keys.F2
-                Call BtnChange_Click_1(sender, e)
+                Call BtnChange_Click(sender, e)
             Case Keys.F3
-                Call BtnExcluir_Click_1(sender, e)
+                Call BtnExcluir_Click(sender, e)
             Case Keys.F7
-                Call BtnNew_Click1(sender, e)
+                Call BtnNew_Click(sender, e)
             Case Keys.F5
-                Call BtnGerar_Click_1(sender, e)
+                Call BtnGerar_Click(sender, e)
         End Select
     End Sub
 
@@ -523,7 +523,7 @@ Public Class FrmAbertura
         System.Diagnostics.Process.Start("www.facebook.com.br/empresaexemplo")
     End Sub
 
-    Private Sub BtnNew_Click1(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles BtnNew.Click
+    Private Sub BtnNew_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles BtnNew.Click
         ' Tag carries the mode, "NEW" or "CHANGE", to FrmCadFunc.
         FrmCadFunc.Tag = "NEW"
         FrmCadFunc.ShowDialog()
@@ -532,7 +532,7 @@ Public Class FrmAbertura
         Call Carrega_Grid_Func()
     End Sub
 
-    Private Sub BtnChange_Click_1(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles BtnChange.Click
+    Private Sub BtnChange_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles BtnChange.Click
         Try
             ' A RowCount of 1 means only the grid's new-row placeholder is present. Or evaluates
             ' both sides, so when CurrentRow is Nothing the exception goes to the Catch, which
@@ -556,7 +556,7 @@ Public Class FrmAbertura
         End Try
     End Sub
 
-    Private Sub BtnExcluir_Click_1(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles BtnExcluir.Click
+    Private Sub BtnExcluir_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles BtnExcluir.Click
         Try
             ' Same guard as the change button. A missing current row ends in the Catch with the
             ' same message.
@@ -598,13 +598,13 @@ Public Class FrmAbertura
     ''' <summary>
     ''' End stops the application at once; no form closing events or other code run.
     ''' </summary>
-    Private Sub BtnExit_Click_1(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles BtnExit.Click
+    Private Sub BtnExit_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles BtnExit.Click
         If MsgBox("Deseja realmente fechar o modulo de admissão RalviZa?", vbYesNo + vbQuestion, "Módulo Admissão RalviZa") = vbYes Then
             End
         End If
     End Sub
 
-    Private Sub BtnLocalArq_Click_1(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles BtnLocalArq.Click
+    Private Sub BtnLocalArq_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles BtnLocalArq.Click
 
         FBD1.Description = "Selecione uma pasta para salvar o arquivo"
         ' With MyComputer as the root, any drive can be picked.
@@ -618,7 +618,7 @@ Public Class FrmAbertura
 
     End Sub
 
-    Private Sub BtnGerar_Click_1(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles BtnGerar.Click
+    Private Sub BtnGerar_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles BtnGerar.Click
         Call Sl_Gera_Arq_txt()
     End Sub
 
@@ -778,7 +778,7 @@ Public Class FrmAbertura
     ''' itself; this handler toggles the value. Rows whose hidden ID is not numeric, such as the
     ''' new-row placeholder, are skipped.
     ''' </summary>
-    Private Sub GridFunc_CellContentClick_1(ByVal sender As System.Object, ByVal e As System.Windows.Forms.DataGridViewCellEventArgs) Handles GridFunc.CellContentClick
+    Private Sub GridFunc_CellContentClick(ByVal sender As System.Object, ByVal e As System.Windows.Forms.DataGridViewCellEventArgs) Handles GridFunc.CellContentClick
         If e.ColumnIndex() = 0 Then
             If Not IsNumeric(GridFunc.CurrentRow.Cells(1).Value) Then
                 Exit Sub
@@ -792,7 +792,7 @@ Public Class FrmAbertura
         End If
     End Sub
 
-    Private Sub BtnConfigMail_Click_1(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles BtnConfigMail.Click
+    Private Sub BtnConfigMail_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles BtnConfigMail.Click
         ConfigMail.ShowDialog()
     End Sub
 
