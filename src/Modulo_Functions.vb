@@ -75,9 +75,7 @@ Module Modulo_Functions
         Str = Replace(Str, "-", "")
         Str = Replace(Str, ",", "")
         Str = Replace(Str, "/", "")
-        Dim FgNewStr As String
-        FgNewStr = Trim(Str)
-        Return FgNewStr
+        Return Trim(Str)
     End Function
 
 End Module
